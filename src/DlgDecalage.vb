@@ -1,0 +1,92 @@
+Option Explicit On
+
+Public Class DlgDecalage
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ' Code exécuté lorsque l'utisateur clique sur "Valider" :
+        ' conversion des valeurs données par l'utilisateur en nombres et décalage
+
+        Dim ConfREST As String
+        Dim ConfFREST As String
+        Dim RESTIsNumeric As Boolean
+        Dim FRESTIsNumeric As Boolean
+        Dim REST As Short
+        Dim FREST As Short
+
+        ' Trimming and upper-casing first let " k " count as K, and accents are replaced before
+        ' the letter test.
+        ConfREST = Codes.RemplacerAccents(UCase(Trim(ConfDepart.Text)))
+        ConfFREST = Codes.RemplacerAccents(UCase(Trim(ConfFin.Text)))
+
+        'Traitement de la valeur de départ
+        If ConfREST = "" Then
+            MsgBox("Valeur de départ incorrecte : Le champ est vide !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        ElseIf IsNumeric(ConfREST) Then
+            ' A number is taken modulo 26, so 30 acts as 4.
+            REST = CShort(ConfREST) Mod 26
+            RESTIsNumeric = True
+        ElseIf ConfREST.Length > 1 Then
+            MsgBox("Valeur de départ incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        ElseIf Codes.EstLettre(ConfREST) Then
+            ' Letters map to their alphabet position: A is 1, and K is 75 − 64 = 11.
+            REST = CShort(Asc(ConfREST)) - CShort(64)
+            RESTIsNumeric = False
+        Else
+            MsgBox("Valeur de départ incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        End If
+
+        'Traitement de la valeur de fin
+        If ConfFREST = "" Then
+            MsgBox("Valeur de fin incorrecte : Le champ est vide !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        ElseIf IsNumeric(ConfFREST) Then
+            FREST = CShort(ConfFREST) Mod 26
+            FRESTIsNumeric = True
+        ElseIf ConfFREST.Length > 1 Then
+            MsgBox("Valeur de fin incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        ElseIf Codes.EstLettre(ConfFREST) Then
+            FREST = CShort(Asc(ConfFREST)) - CShort(64)
+            FRESTIsNumeric = False
+        Else
+            MsgBox("Valeur de fin incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        End If
+
+        'Test de cohérence pour les nombres (1 sur deux minimum doit être une lettre)
+        If RESTIsNumeric And FRESTIsNumeric Then
+            MsgBox("Au moins une des deux valeurs doit être une lettre !", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        End If
+        'Test de cohérence pour la position de lettre dans la conf de décalage : (pour coder => valeur de départ, pour décoder => valeur de fin)
+        If RESTIsNumeric And ConfType.SelectedIndex = 0 Then
+            MsgBox("En mode 'Coder un message', la valeur de départ doit être une lettre", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        ElseIf FRESTIsNumeric And ConfType.SelectedIndex = 1 Then
+            MsgBox("En mode 'Décoder un message', la valeur de fin doit être une lettre", MsgBoxStyle.Exclamation, "Erreur")
+            Exit Sub
+        End If
+
+        'On enregistre le décalage dans le formulaire principal
+        FrmScoutocode.ConfDecalageDecalage.Value = CDec(CStr(FREST - REST))
+        ' Marks the shift as using numbers whenever either side was given as one.
+        FrmScoutocode.ConfDecalageNombres.Checked = (RESTIsNumeric Or FRESTIsNumeric)
+        FrmScoutocode.ConfDecalageType.SelectedIndex = ConfType.SelectedIndex
+
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+    Private Sub DlgDecalage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Coding is preselected, so the mode checks on validation start from a valid index.
+        ConfType.SelectedIndex = 0
+    End Sub
+End Class

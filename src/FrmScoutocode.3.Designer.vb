@@ -1,0 +1,4 @@
+Partial Class FrmScoutocode
+    Inherits System.Windows.Forms.Form
+
+End Class
