@@ -1,4 +1,0 @@
-Partial Class FrmScoutocode
-    Inherits System.Windows.Forms.Form
-
-End Class
