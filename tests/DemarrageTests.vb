@@ -1,6 +1,7 @@
 Public Class DemarrageTests
     <Fact>
     Sub LeChargementRemplitLeTexteEtLesPremiersReglages()
+        Principale().Close() ' A window that another test has changed gives way to a new one.
         Dim Frm = Principale()
         Assert.Equal("Bâchez la queue du wagon-taxi avec les pyjamas du fakir.", Frm.TxtACoder.Text)
         Assert.Equal(0, Frm.ConfMorseListe.SelectedIndex)
