@@ -472,7 +472,7 @@ Partial Class FrmScoutocode
         Me.LblInfoAleatoire.TabIndex = 1
         Me.LblInfoAleatoire.Text = "Les champs en gras acceptent plusieurs valeurs." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Celles-ci seront choisies aléatoirement lors de la gé" & _
             "nération du code." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Vous deve" & _
-            "z les séparer par un $."
+            "z les séparer par un §."
         '
         'TabBas
         '
