@@ -4,16 +4,22 @@ Imports System.Text.RegularExpressions
 Public Class CodageTests
     Const Message As String = "Le chat. Un os"
 
+    ''' <summary>Each preset of Liste, picked in turn, stays picked and fills both fields: the first
+    ''' three as Reglages gives them, then vowels and consonants, then even and odd digits.</summary>
+    Private Sub ReglagesRemplis(ByVal Liste As ListBox, ByVal Champ0 As TextBox, ByVal Champ1 As TextBox, ByVal ParamArray Reglages() As String)
+        Reglages = Reglages.Concat({"a§e§i§o§u§y", "b§c§d§f§g§h§j§k§l§m§n§p§q§r§s§t§v§w§x§z", "0§2§4§6§8", "1§3§5§7§9"}).ToArray()
+        For Choix = 0 To 4
+            Liste.SelectedIndex = Choix
+            Assert.Equal(Choix, Liste.SelectedIndex)
+            Assert.Equal(Reglages(2 * Choix), Champ0.Text)
+            Assert.Equal(Reglages(2 * Choix + 1), Champ1.Text)
+        Next
+    End Sub
+
     <Fact>
     Sub MorseSuitLesReglagesEtLesSeparateurs()
         Dim Frm = Principale()
-        Dim Reglages = {".", "-", "-", ".", "0", "1", "a§e§i§o§u§y", "b§c§d§f§g§h§j§k§l§m§n§p§q§r§s§t§v§w§x§z", "0§2§4§6§8", "1§3§5§7§9"}
-        For Choix = 0 To 4
-            Frm.ConfMorseListe.SelectedIndex = Choix
-            Assert.Equal(Choix, Frm.ConfMorseListe.SelectedIndex)
-            Assert.Equal(Reglages(2 * Choix), Frm.ConfMorseTi.Text)
-            Assert.Equal(Reglages(2 * Choix + 1), Frm.ConfMorseTa.Text)
-        Next
+        ReglagesRemplis(Frm.ConfMorseListe, Frm.ConfMorseTi, Frm.ConfMorseTa, ".", "-", "-", ".", "0", "1")
         Frm.ConfMorseAleaLimite.Checked = False
         Frm.ConfMorseListe.SelectedIndex = 1
         Frm.ConfMorseSepTiTa.Text = ","
@@ -29,13 +35,7 @@ Public Class CodageTests
     <Fact>
     Sub BinaireEcritLaPlaceDeChaqueLettre()
         Dim Frm = Principale()
-        Dim Reglages = {"0", "1", "1", "0", ".", "-", "a§e§i§o§u§y", "b§c§d§f§g§h§j§k§l§m§n§p§q§r§s§t§v§w§x§z", "0§2§4§6§8", "1§3§5§7§9"}
-        For Choix = 0 To 4
-            Frm.ConfBinaireListe.SelectedIndex = Choix
-            Assert.Equal(Choix, Frm.ConfBinaireListe.SelectedIndex)
-            Assert.Equal(Reglages(2 * Choix), Frm.ConfBinaire0.Text)
-            Assert.Equal(Reglages(2 * Choix + 1), Frm.ConfBinaire1.Text)
-        Next
+        ReglagesRemplis(Frm.ConfBinaireListe, Frm.ConfBinaire0, Frm.ConfBinaire1, "0", "1", "1", "0", ".", "-")
         Frm.ConfBinaireListe.SelectedIndex = 0
         Assert.Equal("1100 / 101 // 11 / 1000 / 1 / 10100 /// 10101 / 1110 // 1111 / 10011 /// ", Coder(Frm.TabBinaire, Message))
         Frm.ConfBinaireListe.SelectedIndex = 3

@@ -17,21 +17,27 @@ Module Fenetre
         Return Frm.TxtCode.Text
     End Function
 
-    ''' <summary>Runs Action, closes the message box that it shows and returns the box's message
-    ''' (Mono's message box form keeps it in its field msgbox_text).</summary>
-    Function MessageAffiche(ByVal Action As Action) As String
-        Dim Boite As Form = Nothing
+    ''' <summary>Runs Action and, once it shows a new modal form, hands that form to Reponse.</summary>
+    Sub Pendant(ByVal Action As Action, ByVal Reponse As Action(Of Form))
+        Dim Avant = Application.OpenForms.Cast(Of Form).ToList()
         Dim Minuteur As New Timer With {.Interval = 200}
         AddHandler Minuteur.Tick, Sub()
-                                      For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                          If F.Modal Then Boite = F : F.Close()
-                                      Next
-                                      If Boite IsNot Nothing Then Minuteur.Stop()
+                                      Dim Modale = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(F) F.Modal AndAlso Not Avant.Contains(F))
+                                      If Modale IsNot Nothing Then Minuteur.Stop() : Reponse(Modale)
                                   End Sub
         Minuteur.Start()
         Action()
         Minuteur.Stop()
-        If Boite Is Nothing Then Return Nothing
-        Return Boite.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Boite)
+    End Sub
+
+    ''' <summary>Runs Action, closes the message box that it shows and returns the box's message
+    ''' (Mono's message box form keeps it in its field msgbox_text).</summary>
+    Function MessageAffiche(ByVal Action As Action) As String
+        Dim Texte As String = Nothing
+        Pendant(Action, Sub(Boite)
+                            Texte = Boite.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Boite)
+                            Boite.Close()
+                        End Sub)
+        Return Texte
     End Function
 End Module
