@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 ' Each code of the lower tab control, through the "Coder" button of the main window.
 Public Class CodageTests
     Const Message As String = "Le chat. Un os"
