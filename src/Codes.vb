@@ -202,7 +202,7 @@ Module Codes
                                 If Caractere = ")" Then
                                     EstFinMot = True
                                 Else
-                                    If Caractere = vbBack Then
+                                    If Caractere = vbTab Then
                                         EstFinMot = True
                                     Else
                                         If Caractere = "'" Then
@@ -404,8 +404,10 @@ Module Codes
         FinMot = False : FinPhrase = False : PremDeLettre = True : TexteEnNombres = ""
         For Ind = 1 To Len(Texte)
             Ch = Mid(Texte, Ind, 1)
-            ' A gives 1 and Z gives 26, after upper-casing and accent folding.
+            ' A gives 1 and Z gives 26, after upper-casing and accent folding; a digit gives its
+            ' own value.
             Val = Asc(Ch) - 64
+            If IsNumeric(Ch) Then Val = CShort(Ch)
             If EstLettre(Ch) Then
                 If PremDeLettre Then
                     PremDeLettre = False : FinMot = False : FinPhrase = False
