@@ -22,8 +22,8 @@ Public Class DlgDecalage
             MsgBox("Valeur de départ incorrecte : Le champ est vide !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
         ElseIf IsNumeric(ConfREST) Then
-            ' A number is taken modulo 26, so 30 acts as 4.
-            REST = CDbl(ConfREST) Mod 26
+            ' A number is taken modulo 26, so 30 acts as 4 and -1 as 25.
+            REST = (CDbl(ConfREST) Mod 26 + 26) Mod 26
             RESTIsNumeric = True
         ElseIf ConfREST.Length > 1 Then
             MsgBox("Valeur de départ incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
@@ -42,7 +42,7 @@ Public Class DlgDecalage
             MsgBox("Valeur de fin incorrecte : Le champ est vide !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
         ElseIf IsNumeric(ConfFREST) Then
-            FREST = CDbl(ConfFREST) Mod 26
+            FREST = (CDbl(ConfFREST) Mod 26 + 26) Mod 26
             FRESTIsNumeric = True
         ElseIf ConfFREST.Length > 1 Then
             MsgBox("Valeur de fin incorrecte !", MsgBoxStyle.Exclamation, "Erreur")

@@ -32,6 +32,8 @@ Public Class ConfigurationFacileTests
         Assert.Equal(5D, Frm.ConfDecalageDecalage.Value)
         Assert.True(Frm.ConfDecalageNombres.Checked)
         Assert.Equal(1, Frm.ConfDecalageType.SelectedIndex)
+        Assert.Null(Configurer(1, "-25", "Z"))
+        Assert.Equal(25D, Frm.ConfDecalageDecalage.Value)
     End Sub
 
     <Theory>
