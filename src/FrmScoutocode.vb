@@ -367,11 +367,7 @@ Partial Public Class FrmScoutocode
 
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, decides which field this follows. Here it is
-    ''' ConfBinaire0.
-    ''' </summary>
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaire0.TextChanged
+    Private Sub ConfBinaire0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaire0.TextChanged
         ConfBinaireListe.SelectedIndex = 5
     End Sub
 
@@ -379,7 +375,7 @@ Partial Public Class FrmScoutocode
 
     End Sub
 
-    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaire1.TextChanged
+    Private Sub ConfBinaire1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaire1.TextChanged
         ConfBinaireListe.SelectedIndex = 5
     End Sub
 
@@ -387,7 +383,7 @@ Partial Public Class FrmScoutocode
 
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSep01.TextChanged
+    Private Sub ConfBinaireSep01_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSep01.TextChanged
         ConfBinaireListe.SelectedIndex = 5
     End Sub
 
@@ -395,7 +391,7 @@ Partial Public Class FrmScoutocode
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSepMots.TextChanged
+    Private Sub ConfBinaireSepMots_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSepMots.TextChanged
         ConfBinaireListe.SelectedIndex = 5
     End Sub
 
@@ -403,7 +399,7 @@ Partial Public Class FrmScoutocode
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSepPhrases.TextChanged
+    Private Sub ConfBinaireSepPhrases_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSepPhrases.TextChanged
         ConfBinaireListe.SelectedIndex = 5
     End Sub
 
@@ -411,7 +407,7 @@ Partial Public Class FrmScoutocode
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSepLettres.TextChanged
+    Private Sub ConfBinaireSepLettres_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfBinaireSepLettres.TextChanged
         ConfBinaireListe.SelectedIndex = 5
     End Sub
 
