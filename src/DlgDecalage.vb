@@ -5,74 +5,74 @@ Public Class DlgDecalage
         ' Code exécuté lorsque l'utisateur clique sur "Valider" :
         ' conversion des valeurs données par l'utilisateur en nombres et décalage
 
-        Dim ConfREST As String
-        Dim ConfFREST As String
-        Dim RESTIsNumeric As Boolean
-        Dim FRESTIsNumeric As Boolean
-        Dim REST As Short
-        Dim FREST As Short
+        Dim ValeurDepart As String
+        Dim ValeurFin As String
+        Dim DepartEstNombre As Boolean
+        Dim FinEstNombre As Boolean
+        Dim Depart As Short
+        Dim Fin As Short
 
         ' Trimming and upper-casing first let " k " count as K, and accents are replaced before
         ' the letter test.
-        ConfREST = Codes.RemplacerAccents(UCase(Trim(ConfDepart.Text)))
-        ConfFREST = Codes.RemplacerAccents(UCase(Trim(ConfFin.Text)))
+        ValeurDepart = Codes.RemplacerAccents(UCase(Trim(ConfDepart.Text)))
+        ValeurFin = Codes.RemplacerAccents(UCase(Trim(ConfFin.Text)))
 
         'Traitement de la valeur de départ
-        If ConfREST = "" Then
+        If ValeurDepart = "" Then
             MsgBox("Valeur de départ incorrecte : Le champ est vide !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
-        ElseIf IsNumeric(ConfREST) Then
+        ElseIf IsNumeric(ValeurDepart) Then
             ' A number is taken modulo 26, so 30 acts as 4 and -1 as 25.
-            REST = (CDbl(ConfREST) Mod 26 + 26) Mod 26
-            RESTIsNumeric = True
-        ElseIf ConfREST.Length > 1 Then
+            Depart = (CDbl(ValeurDepart) Mod 26 + 26) Mod 26
+            DepartEstNombre = True
+        ElseIf ValeurDepart.Length > 1 Then
             MsgBox("Valeur de départ incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
-        ElseIf Codes.EstLettre(ConfREST) Then
+        ElseIf Codes.EstLettre(ValeurDepart) Then
             ' Letters map to their alphabet position: A is 1, and K is 75 − 64 = 11.
-            REST = CShort(Asc(ConfREST)) - CShort(64)
-            RESTIsNumeric = False
+            Depart = Asc(ValeurDepart) - 64
+            DepartEstNombre = False
         Else
             MsgBox("Valeur de départ incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
         End If
 
         'Traitement de la valeur de fin
-        If ConfFREST = "" Then
+        If ValeurFin = "" Then
             MsgBox("Valeur de fin incorrecte : Le champ est vide !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
-        ElseIf IsNumeric(ConfFREST) Then
-            FREST = (CDbl(ConfFREST) Mod 26 + 26) Mod 26
-            FRESTIsNumeric = True
-        ElseIf ConfFREST.Length > 1 Then
+        ElseIf IsNumeric(ValeurFin) Then
+            Fin = (CDbl(ValeurFin) Mod 26 + 26) Mod 26
+            FinEstNombre = True
+        ElseIf ValeurFin.Length > 1 Then
             MsgBox("Valeur de fin incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
-        ElseIf Codes.EstLettre(ConfFREST) Then
-            FREST = CShort(Asc(ConfFREST)) - CShort(64)
-            FRESTIsNumeric = False
+        ElseIf Codes.EstLettre(ValeurFin) Then
+            Fin = Asc(ValeurFin) - 64
+            FinEstNombre = False
         Else
             MsgBox("Valeur de fin incorrecte !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
         End If
 
         'Test de cohérence pour les nombres (1 sur deux minimum doit être une lettre)
-        If RESTIsNumeric And FRESTIsNumeric Then
+        If DepartEstNombre And FinEstNombre Then
             MsgBox("Au moins une des deux valeurs doit être une lettre !", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
         End If
         'Test de cohérence pour la position de lettre dans la conf de décalage : (pour coder => valeur de départ, pour décoder => valeur de fin)
-        If RESTIsNumeric And ConfType.SelectedIndex = 0 Then
+        If DepartEstNombre And ConfType.SelectedIndex = 0 Then
             MsgBox("En mode 'Coder un message', la valeur de départ doit être une lettre", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
-        ElseIf FRESTIsNumeric And ConfType.SelectedIndex = 1 Then
+        ElseIf FinEstNombre And ConfType.SelectedIndex = 1 Then
             MsgBox("En mode 'Décoder un message', la valeur de fin doit être une lettre", MsgBoxStyle.Exclamation, "Erreur")
             Exit Sub
         End If
 
         'On enregistre le décalage dans le formulaire principal
-        FrmScoutocode.ConfDecalageDecalage.Value = CDec(CStr(FREST - REST))
+        FrmScoutocode.ConfDecalageDecalage.Value = Fin - Depart
         ' Marks the shift as using numbers whenever either side was given as one.
-        FrmScoutocode.ConfDecalageNombres.Checked = (RESTIsNumeric Or FRESTIsNumeric)
+        FrmScoutocode.ConfDecalageNombres.Checked = (DepartEstNombre Or FinEstNombre)
         FrmScoutocode.ConfDecalageType.SelectedIndex = ConfType.SelectedIndex
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
