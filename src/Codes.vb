@@ -71,11 +71,11 @@ Module Codes
     End Sub
     Function RemplacerAccents(ByVal Chaine As String)
         Dim Chaine2 As String
-        Dim IQ, Num, Val As Short
-        ' IQ is Short, so a text longer than 32767 characters overflows. The Short loop counters
+        Dim Num, Val As Short
+        ' Num is Short, so a text longer than 32767 characters overflows. The Short loop counters
         ' elsewhere share this limit.
-        Chaine2 = "" : IQ = Len(Chaine)
-        For Num = 1 To IQ
+        Chaine2 = ""
+        For Num = 1 To Len(Chaine)
             Val = Asc(Mid(Chaine, Num, 1))
             ' The index is Asc, so only characters with Asc in 0..255 have an entry. InitAccents
             ' must have run first, or every entry is Nothing and the text comes back empty.
@@ -118,8 +118,8 @@ Module Codes
     Function RemplacerChiffres(ByVal Chaine As String)
         Dim Ch, Chaine2 As String
         Dim Ind As Short
-        Dim IR As Boolean
-        Chaine2 = "" : IR = False
+        Dim ApresLettre As Boolean
+        Chaine2 = "" : ApresLettre = False
         For Ind = 1 To Len(Chaine)
             Ch = Mid(Chaine, Ind, 1)
             If EstLettre(Ch) Then
@@ -127,14 +127,14 @@ Module Codes
                     Ch = Chiffres(CShort(Ch))
                     ' A space goes before a digit's word only when it follows a letter or digit.
                     ' "a12" becomes "a un deux" and "12" becomes "un deux".
-                    If IR Then Chaine2 &= " " & Ch
-                    If Not IR Then Chaine2 &= Ch
+                    If ApresLettre Then Chaine2 &= " " & Ch
+                    If Not ApresLettre Then Chaine2 &= Ch
                 Else
                     Chaine2 &= Ch
                 End If
-                IR = True
+                ApresLettre = True
             Else
-                Chaine2 &= Ch : IR = False
+                Chaine2 &= Ch : ApresLettre = False
             End If
         Next Ind
         Return Chaine2
@@ -319,15 +319,12 @@ Module Codes
     End Function
     'Renversement
     Function RenversementCamoufle(ByVal Texte As String) As String
-        Dim Ch, Camou, Chaine, Chaine2 As String
-        Dim Ind, InstrF As Short
-        InstrF = 1
-        Chaine = Texte
-        InstrF = InStr(InstrF, Texte, ".")
+        Dim Ch, Camou, Chaine2 As String
+        Dim Ind As Short
         Chaine2 = ""
         Camou = ""
-        For Ind = 1 To Len(Chaine)
-            Ch = Mid(Chaine, Ind, 1)
+        For Ind = 1 To Len(Texte)
+            Ch = Mid(Texte, Ind, 1)
             If EstLettre(RemplacerAccents(Ch)) Then Chaine2 &= Ch
             ' The mask holds one digit per original character, "1" where LCase changes it. It
             ' lines up with Chaine2 because each index is brought back to its full width before it
@@ -339,8 +336,8 @@ Module Codes
             End If
         Next Ind
         Chaine2 = LCase(StrReverse(Chaine2))
-        For Ind = 1 To Len(Chaine)
-            Ch = Mid(Chaine, Ind, 1)
+        For Ind = 1 To Len(Texte)
+            Ch = Mid(Texte, Ind, 1)
             If Not EstLettre(RemplacerAccents(Ch)) Then
                 ' Letters were reversed without the other characters, so each non-letter is put
                 ' back at its own index. Letters swap ends while spaces and punctuation keep their
@@ -349,7 +346,7 @@ Module Codes
             Else
                 ' Capitals are restored by position, not by letter. The mask of "Le chat." is
                 ' "10000000", so only the first letter of the result is raised.
-                If CShort(Mid(Camou, Ind, 1)) = 1 Then _
+                If Mid(Camou, Ind, 1) = "1" Then _
                     Chaine2 = Left(Chaine2, Ind - 1) & UCase(Mid(Chaine2, Ind, 1)) & Right(Chaine2, Len(Chaine2) - Ind)
             End If
         Next Ind
@@ -592,22 +589,22 @@ Module Codes
         Next Ind : ConvCodePerso &= SepPhrase
     End Function
     Function ConvCodeDecalage(ByRef Texte As String, ByRef Decal As Short, ByRef OptConvNombres As Boolean, ByRef SepLettre As String, ByRef SepMot As String, ByRef SepPhrase As String) As String
-        Dim Ch, TE, TM As String
+        Dim Ch, TexteC, TexteDecale As String
         Dim DI As Short
-        TM = ""
-        TE = RemplacerAccents(Texte)
+        TexteDecale = ""
+        TexteC = RemplacerAccents(Texte)
         ' Decal is ByRef, so the caller's variable receives the reduced value.
         Decal = Reste(Decal, 26)
-        For DI = 1 To Len(TE)
-            Ch = Mid(TE, DI, 1)
+        For DI = 1 To Len(TexteC)
+            Ch = Mid(TexteC, DI, 1)
             ' Digits are left unshifted; only letters move.
             If EstLettre(Ch) And Not IsNumeric(Ch) Then Ch = CarDecal(Ch, Decal)
-            TM &= Ch
+            TexteDecale &= Ch
         Next DI
         If OptConvNombres Then
-            ConvCodeDecalage = TexteEnNombres(TM, SepLettre, SepMot, SepPhrase)
+            ConvCodeDecalage = TexteEnNombres(TexteDecale, SepLettre, SepMot, SepPhrase)
         Else
-            ConvCodeDecalage = TM
+            ConvCodeDecalage = TexteDecale
         End If
     End Function
     Function ConvCodePortable(ByVal Texte As String, ByVal SepLettre As String, ByVal SepMot As String, ByVal SepPhrase As String) As String
